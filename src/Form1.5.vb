@@ -336,7 +336,7 @@ Partial Friend Class Form1
 
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         AboutBox1.Visible = True
     End Sub
 
