@@ -211,7 +211,7 @@ Partial Friend Class Form1
     End Sub
     Private Sub Command78_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command78.Click
         lblelement.Text = "Br"
-        lblnum.Text = "36"
+        lblnum.Text = "35"
         lblname.Text = "Bromine"
         lblAtomic.Text = "79.904"
         lblOxidation.Text = "&+1,+5"

@@ -240,7 +240,7 @@ Partial Friend Class Form1
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command104.Click
         lblelement.Text = "Ac"
         lblnum.Text = "89"
         lblname.Text = "Actinium"
@@ -300,7 +300,7 @@ Partial Friend Class Form1
     ''' <summary>
     ''' Only names longer than two characters add a history entry.
     ''' </summary>
-    Private Sub Label1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.TextChanged
 
         If (lblname.Text.Length > 2) Then
             ' Inserting at 0 puts the newest name first, matching the prepend to TextBox2 below.
