@@ -270,7 +270,7 @@ Partial Friend Class Form1
     ''' This builds the same 11-line block as Label1_TextChanged, so keep the two in step. The
     ''' result is never empty, which Clipboard.SetText would reject.
     ''' </summary>
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         TextBox1.Text = ("Name: " & lblname.Text & vbNewLine & "Symbol: " & lblelement.Text & vbNewLine & _
                 "Atomic No. " & lblnum.Text & vbNewLine & "Atomic Weight: " & lblAtomic.Text & vbNewLine & _
                 "Oxidation State: " & lblOxidation.Text & vbNewLine & "Melting Point: " & lblMelting.Text & vbNewLine & _
@@ -284,7 +284,7 @@ Partial Friend Class Form1
     ''' Form2 here is the default form instance, so its controls keep their contents between
     ''' openings.
     ''' </summary>
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Form2.Visible = False
         Form2.Visible = True
         Form2.TextBox1.Text = TextBox1.Text
@@ -318,7 +318,7 @@ Partial Friend Class Form1
 
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Form3.Visible = True
         ' Names shorter than two characters fall back to the general table site.
         If lblname.Text.Length > 1 Then
@@ -328,7 +328,7 @@ Partial Friend Class Form1
 
     End Sub
 
-    Private Sub mfalink2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mfalink2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mfalink2.Click
         Shell("cmd /c start http://www.vendor-home.example")
     End Sub
 

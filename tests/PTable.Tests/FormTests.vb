@@ -71,4 +71,75 @@ Public Class FormTests
         Next
         Assert.Equal(Enumerable.Range(1, 118), numbers.OrderBy(Function(number) number))
     End Sub
+
+    <Fact>
+    Public Sub CopyPutsTheElementBlockOnTheClipboard()
+        Dim main = Shown()
+        main.Command3.PerformClick()
+        main.Button1.PerformClick()
+        Dim block = Clipboard.GetText().Split({vbNewLine}, StringSplitOptions.None)
+        Assert.Equal(main.TextBox1.Text, Clipboard.GetText())
+        Assert.Equal({"Name: Sodium", "Symbol: Na", "Atomic No. 11"}, block.Take(3))
+        Assert.Equal({"Kind: SOLID", ""}, block.Skip(10))
+    End Sub
+
+    <Fact>
+    Public Sub HistoryListsTheViewedElementsNewestFirstAndShowsTheSelectedOne()
+        Dim main = Shown()
+        main.Command3.PerformClick()
+        main.Command70.PerformClick()
+        main.Button2.PerformClick()
+        Dim history = PTable.My.Forms.Form2
+        Assert.True(history.Visible)
+        Assert.Equal({"oxygen", "sodium"}, history.ListBox1.Items.Cast(Of String))
+        history.ListBox1.SelectedIndex = 1
+        Dim block = history.TextBox1.Lines
+        Assert.Equal({"Name: Sodium", "Symbol: Na"}, block.Take(2))
+        Assert.Equal("Kind: SOLID", block.Last())
+        Assert.Equal(11, block.Length)
+    End Sub
+
+    <Fact>
+    Public Sub HistoryWithNoSelectionLeavesTheDetailBoxEmpty()
+        Dim main = Shown()
+        main.Command3.PerformClick()
+        main.Button2.PerformClick()
+        Dim history = PTable.My.Forms.Form2
+        history.ListBox1.SelectedIndex = 0
+        history.ListBox1.ClearSelected()
+        Assert.Equal("", history.TextBox1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub MoreOpensTheDetailsWindow()
+        Dim main = Shown()
+        main.Command70.PerformClick()
+        main.Button3.PerformClick()
+        Assert.True(PTable.My.Forms.Form3.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub VendorLinksHandTheVendorSiteToCmd()
+        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        Dim record = IO.Path.Combine(folder, "record")
+        IO.Directory.CreateDirectory(folder)
+        IO.File.WriteAllText(IO.Path.Combine(folder, "cmd"), "#!/bin/sh" & vbLf & "echo ""$@"" >> " & record & vbLf)
+        Process.Start("chmod", "+x " & IO.Path.Combine(folder, "cmd")).WaitForExit()
+        Dim path = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", folder & IO.Path.PathSeparator & path)
+        Try
+            Dim main = Shown()
+            main.mfalink.PerformClick()
+            main.mfalink2.Visible = True
+            main.mfalink2.PerformClick()
+            Dim waited = Stopwatch.StartNew()
+            While (Not IO.File.Exists(record) OrElse IO.File.ReadAllLines(record).Length < 2) AndAlso waited.Elapsed.TotalSeconds < 10
+                Threading.Thread.Sleep(50)
+            End While
+            Assert.Equal({"/c start http://www.vendor-home.example", "/c start http://www.vendor-site.example"},
+                         IO.File.ReadAllLines(record).OrderBy(Function(line) line))
+        Finally
+            Environment.SetEnvironmentVariable("PATH", path)
+        End Try
+    End Sub
 End Class
