@@ -339,7 +339,7 @@ Partial Friend Class Form1
 		lblBoiling.text = "1473"
 		lblDensity.text = "11.85"
 		lblElectro.text = "1.62"
-		lblrad.text = "170"
+		lblrad.text = "1.70"
 		lblkind.text = "SOLID"
 
 		Label2.ForeColor = System.Drawing.ColorTranslator.FromOle(&HFFFFFF)

@@ -63,13 +63,22 @@ Public Class FormTests
     Public Sub EveryElementButtonShowsItsOwnElement()
         Dim main = Shown()
         Dim numbers As New List(Of Integer)
+        Dim measured As New Dictionary(Of String, String)
         For n = 1 To 118
             Dim button = DirectCast(main.Controls("Command" & n), Button)
             button.PerformClick()
             Assert.Equal(button.Text, main.lblelement.Text)
             numbers.Add(CInt(main.lblnum.Text))
+            ' Every radius is in the same unit as 1.50 or 1.54.
+            Assert.True(main.lblrad.Text = "-" OrElse Double.Parse(main.lblrad.Text, Globalization.CultureInfo.InvariantCulture) < 10, main.lblname.Text & ": " & main.lblrad.Text)
+            If main.lblMelting.Text <> "-" Then
+                measured(main.lblname.Text) = String.Join(" ", main.lblAtomic.Text, main.lblOxidation.Text, main.lblMelting.Text,
+                                                          main.lblBoiling.Text, main.lblDensity.Text, main.lblElectro.Text, main.lblrad.Text)
+            End If
         Next
         Assert.Equal(Enumerable.Range(1, 118), numbers.OrderBy(Function(number) number))
+        ' No element shows another's measured values.
+        Assert.Equal(measured.Count, measured.Values.Distinct().Count())
     End Sub
 
     <Fact>
