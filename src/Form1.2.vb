@@ -110,7 +110,7 @@ Partial Friend Class Form1
 
         lblelement.Text = "Es"
         lblnum.Text = "99"
-        lblname.Text = "Einsteintium"
+        lblname.Text = "Einsteinium"
         lblAtomic.Text = "(252)"
         lblOxidation.Text = "+3"
         lblMelting.Text = "-"

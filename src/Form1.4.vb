@@ -170,7 +170,7 @@ Partial Friend Class Form1
     Private Sub Command76_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command76.Click
         lblelement.Text = "F"
         lblnum.Text = "9"
-        lblname.Text = "Flourine"
+        lblname.Text = "Fluorine"
         lblAtomic.Text = "18.9984"
         lblOxidation.Text = "-1"
         lblMelting.Text = "-219.62"
@@ -502,7 +502,7 @@ Partial Friend Class Form1
     Private Sub Command9_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command9.Click
         lblelement.Text = "Mg"
         lblnum.Text = "12"
-        lblname.Text = "Magnessium"
+        lblname.Text = "Magnesium"
         lblAtomic.Text = "24.3050"
         lblOxidation.Text = "+2"
         lblMelting.Text = "649"
