@@ -14,7 +14,7 @@ Public Class Form2
         Dim item = ListBox1.SelectedIndex
 
         ' A negative index means nothing is selected, so the box stays cleared.
-        If (item >= 0 AndAlso Form1.TextBox2.Lines.Length >= (13 * item)) Then
+        If (item >= 0 AndAlso Form1.TextBox2.Lines.Length >= (13 * item + 11)) Then
 
             TextBox1.Text = (Form1.TextBox2.Lines(13 * item) & vbNewLine & Form1.TextBox2.Lines(13 * item + 1) & vbNewLine & _
                         Form1.TextBox2.Lines(13 * item + 2) & vbNewLine & Form1.TextBox2.Lines(13 * item + 3) & vbNewLine & _
