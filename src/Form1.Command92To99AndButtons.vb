@@ -216,7 +216,7 @@ Partial Friend Class Form1
     ''' <summary>
     ''' This keeps the same order as the Command handlers: labels first, Label1 last.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Lanthanum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         lblelement.Text = "La"
         lblnum.Text = "57"
         lblname.Text = "Lanthanum"
@@ -240,7 +240,7 @@ Partial Friend Class Form1
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command104.Click
+    Private Sub Command104_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command104.Click
         lblelement.Text = "Ac"
         lblnum.Text = "89"
         lblname.Text = "Actinium"
@@ -270,7 +270,7 @@ Partial Friend Class Form1
     ''' This builds the same 11-line block as Label1_TextChanged, so keep the two in step. The
     ''' result is never empty, which Clipboard.SetText would reject.
     ''' </summary>
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         TextBox1.Text = ("Name: " & lblname.Text & vbNewLine & "Symbol: " & lblelement.Text & vbNewLine & _
                 "Atomic No. " & lblnum.Text & vbNewLine & "Atomic Weight: " & lblAtomic.Text & vbNewLine & _
                 "Oxidation State: " & lblOxidation.Text & vbNewLine & "Melting Point: " & lblMelting.Text & vbNewLine & _
@@ -284,7 +284,7 @@ Partial Friend Class Form1
     ''' Form2 here is the default form instance, so its controls keep their contents between
     ''' openings.
     ''' </summary>
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Form2.Visible = False
         Form2.Visible = True
         Form2.TextBox1.Text = TextBox1.Text

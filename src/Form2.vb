@@ -1,5 +1,5 @@
 ''' <summary>
-''' This is the history window that Form1.Button2_Click_1 fills.
+''' This is the history window that Form1.Button2_Click fills.
 ''' </summary>
 Public Class Form2
 
