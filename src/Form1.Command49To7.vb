@@ -187,7 +187,8 @@ Partial Friend Class Form1
 		lblnum.text = "114"
 		lblname.text = "Ununquadium"
 		lblAtomic.text = "(289)"
-		' Of the handlers in this region, only this one gives an oxidation state other than "-".
+		' Of the artificially prepared elements in this region, only this one gives an oxidation state
+		' other than "-".
 		lblOxidation.text = "+4"
 		lblMelting.text = "-"
 		lblBoiling.text = "-"
